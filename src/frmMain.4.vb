@@ -6,7 +6,7 @@ Partial Public Class frmMain
 
 #Region "Form"
 
-    Private Sub frmMain_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub frmMain_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         sslAbout.Text = "大航海时代 II 查看器 v" & Application.ProductVersion & " (C) 2006-2009 by sample_dev"
 
         mKouKai2.sPath = Application.StartupPath & "\"
@@ -290,16 +290,16 @@ Partial Public Class frmMain
 
     End Sub
 
-    Private Sub mnuBIG5CP_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub mnuBIG5CP_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuBIG5CP.Click
         ' The dialog is shown modally, so the main form waits until it closes.
         frmBIG5CP.ShowDialog()
     End Sub
 
-    Private Sub mnuTransit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub mnuTransit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuTransit.Click
         frmTransit.ShowDialog()
     End Sub
 
-    Private Sub mnuFileOpen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub mnuFileOpen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuFileOpen.Click
         ' The whole data file is read again and every slot is rebuilt, then the menu labels and
         ' LoadSlot are refreshed.
         LoadData()

@@ -239,7 +239,9 @@ Partial Public Class frmMain
 			lstShipType.SelectedIndex = idxShipType
 			lstPortInfo.SelectedIndex = idxPortInfo
 			
-			lstFinding.SelectedIndex = idxFinding
+			' lstFinding and lstCoun keep their items from one slot to the next, so reselecting the
+			' same entry raises no change event: their pages are then loaded directly.
+			If lstFinding.SelectedIndex = idxFinding Then LoadFinding() Else lstFinding.SelectedIndex = idxFinding
 			lstItemType.SelectedIndex = idxItemType
 			
 			' lvItemHold must already have at least as many rows as nItemHold has entries. A hold
@@ -251,7 +253,7 @@ Partial Public Class frmMain
 					lvItemHold.Items(i).Text = ""
 				End If
 			Next 
-			lstCoun.SelectedIndex = idxCoun
+			If lstCoun.SelectedIndex = idxCoun Then LoadCoun() Else lstCoun.SelectedIndex = idxCoun
 		End With
 	End Sub
 	
@@ -259,43 +261,43 @@ Partial Public Class frmMain
 	''' Each slot menu item only records its slot number and then reloads the whole form through
 	''' LoadSlot.
 	''' </summary>
-	Private Sub mnuSlot0_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) 
+	Private Sub mnuSlot0_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles mnuSlot0.Click
 		idxSaveSlot = 0
 		LoadSlot()
 	End Sub
-	Private Sub mnuSlot1_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) 
+	Private Sub mnuSlot1_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles mnuSlot1.Click
 		idxSaveSlot = 1
 		LoadSlot()
 	End Sub
-	Private Sub mnuSlot2_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) 
+	Private Sub mnuSlot2_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles mnuSlot2.Click
 		idxSaveSlot = 2
 		LoadSlot()
 	End Sub
-	Private Sub mnuSlot3_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) 
+	Private Sub mnuSlot3_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles mnuSlot3.Click
 		idxSaveSlot = 3
 		LoadSlot()
 	End Sub
-	Private Sub mnuSlot4_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) 
+	Private Sub mnuSlot4_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles mnuSlot4.Click
 		idxSaveSlot = 4
 		LoadSlot()
 	End Sub
-	Private Sub mnuSlot5_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) 
+	Private Sub mnuSlot5_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles mnuSlot5.Click
 		idxSaveSlot = 5
 		LoadSlot()
 	End Sub
-	Private Sub mnuSlot6_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) 
+	Private Sub mnuSlot6_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles mnuSlot6.Click
 		idxSaveSlot = 6
 		LoadSlot()
 	End Sub
-	Private Sub mnuSlot7_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) 
+	Private Sub mnuSlot7_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles mnuSlot7.Click
 		idxSaveSlot = 7
 		LoadSlot()
 	End Sub
-	Private Sub mnuSlot8_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) 
+	Private Sub mnuSlot8_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles mnuSlot8.Click
 		idxSaveSlot = 8
 		LoadSlot()
 	End Sub
-	Private Sub mnuSlot9_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) 
+	Private Sub mnuSlot9_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles mnuSlot9.Click
 		idxSaveSlot = 9
 		LoadSlot()
 	End Sub
@@ -323,7 +325,7 @@ Partial Public Class frmMain
 		End With
 	End Sub
 	
-	Private Sub lstRoleLead_SelectedIndexChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub lstRoleLead_SelectedIndexChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles lstRoleLead.SelectedIndexChanged
 		LoadRoleLead()
 	End Sub
 	
@@ -367,11 +369,11 @@ Partial Public Class frmMain
 			
 			txtSailorRev1.Text = Byte2HexStr(.nRev)
 			
-			chkSkill0.Checked = .cSkill0
-			chkSkill1.Checked = .cSkill1
-			chkSkill2.Checked = .cSkill2
-			chkSkill3.Checked = .cSkill3
-			chkSkill4.Checked = .cSkill4
+			chkSkill0.Checked = .Skill(0)
+			chkSkill1.Checked = .Skill(1)
+			chkSkill2.Checked = .Skill(2)
+			chkSkill3.Checked = .Skill(3)
+			chkSkill4.Checked = .Skill(4)
 			
 			txtSailorRev2.Text = .Rev2
 			
@@ -379,7 +381,7 @@ Partial Public Class frmMain
 		End With
 	End Sub
 	
-	Private Sub lstSailor_SelectedIndexChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub lstSailor_SelectedIndexChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles lstSailor.SelectedIndexChanged
 		LoadSailor()
 	End Sub
 	

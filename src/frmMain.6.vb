@@ -312,8 +312,12 @@ Partial Public Class frmMain
     End Sub
     Private Sub btnFleetPort_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnFleetPort.Click
         ' Unlike the guarded jumps, this combo index is used as the port index unchanged, e.g.
-        ' item 5 selects port 5. The same holds for the role-support and girl port buttons below.
+        ' item 5 selects port 5. The same holds for the role-support, girl and country port buttons.
         lstPortInfo.SelectedIndex = cboFleetPort.SelectedIndex
+        tabMain.SelectTab(tpPort)
+    End Sub
+    Private Sub Button1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button1.Click
+        lstPortInfo.SelectedIndex = cboCounPort.SelectedIndex
         tabMain.SelectTab(tpPort)
     End Sub
     Private Sub btnSlotPort_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnSlotPort.Click
