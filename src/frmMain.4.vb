@@ -319,22 +319,24 @@ Partial Public Class frmMain
         FS = New FileStream(mKouKai2.sPath & "koukai2.dat", _
             FileMode.Open, FileAccess.Read, FileShare.Read)
         BR = New BinaryReader(FS)
+        Try
+            For iT As Integer = 0 To CType(mKouKai2.oSaveSlot.Length - 1, Integer)
+                ' Every slot gets a new cSaveSlot, so no data from an earlier load carries over into
+                ' this one.
+                mKouKai2.oSaveSlot(iT) = New cSaveSlot
+                mKouKai2.oSaveSlot(iT).ReadHeader(BR)
+            Next
 
-        For iT As Integer = 0 To CType(mKouKai2.oSaveSlot.Length - 1, Integer)
-            ' Every slot gets a new cSaveSlot, so no data from an earlier load carries over into
-            ' this one.
-            mKouKai2.oSaveSlot(iT) = New cSaveSlot
-            mKouKai2.oSaveSlot(iT).ReadHeader(BR)
-        Next
+            ' This single byte lies between the last slot header and the first slot detail.
+            mKouKai2.nRev = BR.ReadByte
+            For iT As Integer = 0 To CType(mKouKai2.oSaveSlot.Length - 1, Integer)
+                mKouKai2.oSaveSlot(iT).ReadDetail(BR)
+            Next
 
-        ' This single byte lies between the last slot header and the first slot detail.
-        mKouKai2.nRev = BR.ReadByte
-        For iT As Integer = 0 To CType(mKouKai2.oSaveSlot.Length - 1, Integer)
-            mKouKai2.oSaveSlot(iT).ReadDetail(BR)
-        Next
-
-        BR.Close()
-        FS.Close()
+        Finally
+            BR.Close()
+            FS.Close()
+        End Try
 
         ' Each menu item shows the slot number plus one with two digits, followed by the slot's
         ' Label. For example, slot &H9 shows as "[10] ". Ten menu items are set, so oSaveSlot must

@@ -26,12 +26,13 @@ Module mByteStr
         Dim nIdx As Integer
         Dim sBuf() As String
         Dim nBuf() As Byte
-        sBuf = Split(v_str, " ")
+        sBuf = v_str.Split(New Char() {" "c}, StringSplitOptions.RemoveEmptyEntries)
         ReDim nBuf(sBuf.Length - 1)
         For nIdx = 0 To sBuf.Length - 1
             Try
-                ' Input is split on single spaces, so a double space gives an empty token. A token
-                ' that fails to parse or exceeds 255 becomes FF, e.g. "01 ZZ 1A" gives 01 FF 1A.
+                ' Input is split on spaces, and empty tokens are dropped, so an empty box gives no
+                ' bytes. A token that fails to parse or exceeds 255 becomes FF, e.g. "01 ZZ 1A" gives
+                ' 01 FF 1A.
                 nBuf(nIdx) = CByte(CInt("&h" & sBuf(nIdx)))
             Catch ex As Exception
                 nBuf(nIdx) = &HFF
