@@ -462,7 +462,7 @@ Partial Class frmMain
         Me.lvCounInfo = New System.Windows.Forms.ListView
         Me.nudCounGain = New System.Windows.Forms.NumericUpDown
         Me.Label68 = New System.Windows.Forms.Label
-        Me.Button1 = New System.Windows.Forms.Button
+        Me.btnCounPort = New System.Windows.Forms.Button
         Me.cboCounPort = New System.Windows.Forms.ComboBox
         Me.Label30 = New System.Windows.Forms.Label
         Me.Label45 = New System.Windows.Forms.Label

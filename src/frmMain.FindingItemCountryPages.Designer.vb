@@ -542,7 +542,7 @@ Partial Class frmMain
         Me.tpCountry.Controls.Add(Me.lvCounInfo)
         Me.tpCountry.Controls.Add(Me.nudCounGain)
         Me.tpCountry.Controls.Add(Me.Label68)
-        Me.tpCountry.Controls.Add(Me.Button1)
+        Me.tpCountry.Controls.Add(Me.btnCounPort)
         Me.tpCountry.Controls.Add(Me.cboCounPort)
         Me.tpCountry.Controls.Add(Me.Label30)
         Me.tpCountry.Controls.Add(Me.Label45)
@@ -601,14 +601,14 @@ Partial Class frmMain
         Me.Label68.TabIndex = 150
         Me.Label68.Text = "國家收益"
         '
-        'Button1
+        'btnCounPort
         '
-        Me.Button1.Location = New System.Drawing.Point(244, 28)
-        Me.Button1.Name = "Button1"
-        Me.Button1.Size = New System.Drawing.Size(55, 23)
-        Me.Button1.TabIndex = 149
-        Me.Button1.Text = "目的港"
-        Me.Button1.UseVisualStyleBackColor = True
+        Me.btnCounPort.Location = New System.Drawing.Point(244, 28)
+        Me.btnCounPort.Name = "btnCounPort"
+        Me.btnCounPort.Size = New System.Drawing.Size(55, 23)
+        Me.btnCounPort.TabIndex = 149
+        Me.btnCounPort.Text = "目的港"
+        Me.btnCounPort.UseVisualStyleBackColor = True
         '
         'cboCounPort
         '

@@ -316,7 +316,7 @@ Partial Public Class frmMain
         lstPortInfo.SelectedIndex = cboFleetPort.SelectedIndex
         tabMain.SelectTab(tpPort)
     End Sub
-    Private Sub Button1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button1.Click
+    Private Sub btnCounPort_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnCounPort.Click
         lstPortInfo.SelectedIndex = cboCounPort.SelectedIndex
         tabMain.SelectTab(tpPort)
     End Sub

@@ -663,7 +663,7 @@ Partial Public Class frmMain
 		LoadShipLoad()
 	End Sub
 	
-	Private Sub chkBuild_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBkup.CheckedChanged
+	Private Sub chkBkup_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkBkup.CheckedChanged
 		' Keeps the owner combo visibility in step when the backup box is toggled, using the same
 		' rule LoadShipLoad applies after loading.
 		cboShipLoadSailor.Visible = Not chkBkup.Checked

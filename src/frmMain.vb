@@ -151,7 +151,7 @@ Partial Public Class frmMain
     Friend WithEvents TextBox19 As System.Windows.Forms.TextBox
     Friend WithEvents Label18 As System.Windows.Forms.Label
     Friend WithEvents ListBox4 As System.Windows.Forms.ListBox
-    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents btnCounPort As System.Windows.Forms.Button
     Friend WithEvents cboCounPort As System.Windows.Forms.ComboBox
     Friend WithEvents nudCounGain As System.Windows.Forms.NumericUpDown
     Friend WithEvents Label68 As System.Windows.Forms.Label

@@ -1,7 +1,7 @@
 Public Class frmText
     Public sFile As String
     Public nStart As Integer
-    Private Sub frmMemu_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmText_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim i As Integer
         ' The path is sFile appended to mKouKai2.sPath, so sPath must already end with a
         ' separator. The file is opened read-only and shared for reading, and strings are read

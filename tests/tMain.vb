@@ -332,7 +332,7 @@ Public Class tMain
             Assert.Equal(200D, oMain.nudCounGain.Value)
             Assert.Equal("港口10", oMain.cboCounPort.Text)
             Assert.Equal({"-1", "5"}, {oMain.lvCounInfo.Items(3).SubItems(1).Text, oMain.lvCounInfo.Items(3).SubItems(2).Text})
-            Click(oMain, oMain.tpCountry, oMain.Button1)
+            Click(oMain, oMain.tpCountry, oMain.btnCounPort)
             Assert.Same(oMain.tpPort, oMain.tabMain.SelectedTab)
             Assert.Equal("港口10", oMain.txtPortInfoNameS.Text)
         End Using
