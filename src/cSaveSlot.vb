@@ -223,8 +223,7 @@ Public Class cSaveSlot
         Get
             ' nBankH widens to Integer before the multiply, so no Int16 overflow occurs. nBankL is
             ' signed, so parts 12 and 34 give 1234, while 12 and -5 give 1195.
-            Dim v As Integer = nBankH * 100 + nBankL
-            Return v
+            Return nBankH * 100 + nBankL
         End Get
     End Property
 End Class

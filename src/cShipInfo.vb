@@ -26,8 +26,7 @@ Public Class cShipInfo
     ''' </summary>
     Public ReadOnly Property GunType() As Byte
         Get
-            Dim v As Byte = nGunInfo And &HF&
-            Return v
+            Return nGunInfo And &HF
         End Get
     End Property
     ''' <summary>
@@ -36,8 +35,7 @@ Public Class cShipInfo
     ''' </summary>
     Public ReadOnly Property WithGun() As Boolean
         Get
-            Dim v As Boolean = (nGunInfo And &H10&) <> 0
-            Return v
+            Return (nGunInfo And &H10) <> 0
         End Get
     End Property
 End Class

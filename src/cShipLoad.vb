@@ -42,8 +42,7 @@ Public Class cShipLoad
     ''' </summary>
     Public ReadOnly Property IsBkup() As Boolean
         Get
-            Dim v As Boolean = (nOwner And &H80&) <> 0
-            Return v
+            Return (nOwner And &H80) <> 0
         End Get
     End Property
     ''' <summary>
@@ -52,8 +51,7 @@ Public Class cShipLoad
     ''' </summary>
     Public ReadOnly Property OwnerId() As Byte
         Get
-            Dim v As Byte = nOwner And &H7F&
-            Return v
+            Return nOwner And &H7F
         End Get
     End Property
 End Class

@@ -22,8 +22,8 @@ Public Class frmBIG5CP
             nCode += b(1) - nScope
             Dim j As Integer = 0
             For nIdx As Integer = 0 To 239
-                nBuffer(j) = (nCode >> 8) And &HFF&
-                nBuffer(j + 1) = nCode And &HFF&
+                nBuffer(j) = (nCode >> 8) And &HFF
+                nBuffer(j + 1) = nCode And &HFF
                 ' After the 12th code of each row, a CR LF pair goes into the next two bytes, and
                 ' j skips past it.
                 If (nIdx Mod 12) = 11 Then

@@ -65,7 +65,7 @@ Partial Public Class frmMain
         ' Index 0 repeats sPeerage(9), and the whole table follows it. So sPeerage(n) sits at
         ' index n + 1, and entry 9 appears twice, at index 0 and at index 10.
         cboPeerage.Items.Add(mKouKai2.sPeerage(&H9))
-        For iT As Integer = 0 To CType(mKouKai2.sPeerage.Length - 1, Integer)
+        For iT As Integer = 0 To mKouKai2.sPeerage.Length - 1
             cboPeerage.Items.Add(mKouKai2.sPeerage(iT))
         Next
 
@@ -240,7 +240,7 @@ Partial Public Class frmMain
         lstFinding.Items.Clear()
         ' There is one entry per oColony element, in array order, so a list index is also an
         ' oColony index.
-        For iT As Integer = 0 To CType(mKouKai2.oColony.Length - 1, Integer)
+        For iT As Integer = 0 To mKouKai2.oColony.Length - 1
             lstFinding.Items.Add(mKouKai2.oColony(iT).sName)
         Next
         cboFindingType.Items.Clear()
@@ -320,7 +320,7 @@ Partial Public Class frmMain
             FileMode.Open, FileAccess.Read, FileShare.Read)
         BR = New BinaryReader(FS)
         Try
-            For iT As Integer = 0 To CType(mKouKai2.oSaveSlot.Length - 1, Integer)
+            For iT As Integer = 0 To mKouKai2.oSaveSlot.Length - 1
                 ' Every slot gets a new cSaveSlot, so no data from an earlier load carries over into
                 ' this one.
                 mKouKai2.oSaveSlot(iT) = New cSaveSlot
@@ -329,7 +329,7 @@ Partial Public Class frmMain
 
             ' This single byte lies between the last slot header and the first slot detail.
             mKouKai2.nRev = BR.ReadByte
-            For iT As Integer = 0 To CType(mKouKai2.oSaveSlot.Length - 1, Integer)
+            For iT As Integer = 0 To mKouKai2.oSaveSlot.Length - 1
                 mKouKai2.oSaveSlot(iT).ReadDetail(BR)
             Next
 

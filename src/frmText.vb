@@ -2,7 +2,6 @@ Public Class frmText
     Public sFile As String
     Public nStart As Integer
     Private Sub frmText_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Dim i As Integer
         ' The path is sFile appended to mKouKai2.sPath, so sPath must already end with a
         ' separator. The file is opened read-only and shared for reading, and strings are read
         ' from nStart to the last byte.
@@ -12,9 +11,7 @@ Public Class frmText
         sText = mKouKai2.LoadStr(brTmp, nStart, CInt(fsTmp.Length - 1))
         brTmp.Close()
         txtTab.Clear()
-        For i = 0 To sText.Length - 1
-            txtTab.Lines = sText
-        Next
+        txtTab.Lines = sText
 
     End Sub
 End Class
