@@ -4,9 +4,8 @@
 ''' </summary>
 Public Class cSaveSlot
     ''' <summary>
-    ''' The count constants match the declared bounds, since a VB bound is the last index:
-    ''' oRoleLead(5) holds nRoleLeadCount = 6 records, and oPortInfo(129) holds 130, which is
-    ''' nPortNormCount 100 plus nPortSuppCount 30.
+    ''' The arrays are declared with their count less one, since a VB bound is the last index;
+    ''' oPortInfo holds nPortNormCount plus nPortSuppCount records.
     ''' </summary>
     Public Const nRoleLeadCount As Integer = 6
     Public Const nSailorCount As Integer = 120
@@ -48,25 +47,25 @@ Public Class cSaveSlot
     Public nRev04(149) As Byte
     Public oUS04(20) As cUS04
     Public oCountry(6) As cCountry
-    Public oRoleLead(5) As cRoleLead
+    Public oRoleLead(nRoleLeadCount - 1) As cRoleLead
     Public nCash As Int32
     Public nBankH As Int16
     Public nBankL As SByte
     Public nPlayer As Byte
     Public oSailor(nSailorCount - 1) As cSailor
-    Public oRoleSupp(19) As cRoleSupp
+    Public oRoleSupp(nRoleSuppCount - 1) As cRoleSupp
     Public oGirl(nGirlCount - 1) As cGirl
     Public nRev05(2) As Byte
     Public nMember(nMemberCount - 1) As SByte
     Public nSalary(nMemberCount - 1) As Byte
-    Public nItemHold(19) As SByte
+    Public nItemHold(nItemHoldCount - 1) As SByte
     Public nRev06(10) As Byte
     Public oFleet(nFleetCount - 1) As cFleet
     Public oShipLoad(39) As cShipLoad
     Public oShipInfoBkup(nShipBkupCount - 1) As cShipInfo
     Public oShipCfg(64) As cShipCfg
     Public oShipType(nShipTypeCount - 1) As cShipType
-    Public oPortInfo(129) As cPortInfo
+    Public oPortInfo(nPortNormCount + nPortSuppCount - 1) As cPortInfo
     Public oUS02(12) As cUS02
     Public oShipyard(nShipyardCount - 1) As cShipyard
     Public oPortBiz(nPortNormCount - 1) As cPortBiz
@@ -138,9 +137,7 @@ Public Class cSaveSlot
         For j As Integer = 0 To nMember.Length - 1
             nMember(j) = v_br.ReadSByte
         Next
-        ' Reads nMember.Length bytes, which is 30, the same as the size of nSalary, so there is
-        ' one salary byte per nMember entry.
-        nSalary = v_br.ReadBytes(nMember.Length)
+        nSalary = v_br.ReadBytes(nSalary.Length)
         For j As Integer = 0 To nItemHold.Length - 1
             nItemHold(j) = v_br.ReadSByte
         Next

@@ -82,9 +82,9 @@ Partial Public Class frmMain
 
         cboSailorFleet.Items.Clear()
         ' The blank first item shifts every fleet up by one, so GetFleetName(iT) sits at index iT
-        ' + 1. With &H45 there are 70 fleet names and 71 items.
+        ' + 1. With 70 fleets there are 71 items.
         cboSailorFleet.Items.Add("")
-        For iT As Integer = 0 To &H45
+        For iT As Integer = 0 To cSaveSlot.nFleetCount - 1
             cboSailorFleet.Items.Add(mKouKai2.GetFleetName(iT))
         Next
         chkSkill0.Text = mKouKai2.sSystem(&H5C)
@@ -230,7 +230,7 @@ Partial Public Class frmMain
         lvShipYard.Columns.Add("舊船", 100, HorizontalAlignment.Left)
         lvShipYard.Items.Clear()
         ' Five empty rows are made for the shipyard list, to be filled later by row index.
-        For iT As Integer = 0 To 4
+        For iT As Integer = 0 To cShipyard.nShipCount - 1
             Dim lvT As New ListViewItem
             lvT.Text = ""
             lvShipYard.Items.Add(lvT)
@@ -258,8 +258,8 @@ Partial Public Class frmMain
         lvItemHold.Columns.Clear()
         lvItemHold.Columns.Add("隨身物", 88, HorizontalAlignment.Left)
         lvItemHold.Items.Clear()
-        ' The held-item list gets 20 empty rows (0 to &H13), to be filled later by row index.
-        For iT As Integer = 0 To &H13
+        ' The held-item list gets 20 empty rows, to be filled later by row index.
+        For iT As Integer = 0 To cSaveSlot.nItemHoldCount - 1
             Dim lvT As New ListViewItem
             lvT.Text = ""
             lvItemHold.Items.Add(lvT)

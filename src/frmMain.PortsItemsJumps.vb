@@ -55,7 +55,7 @@ Partial Public Class frmMain
             ' leaves item 0 for an id of -1.
             cboPortBizSLPId.SelectedIndex = oPortBiz.nSLPId + 1
             ' The spinner shows ten times the stored value, e.g. a stored 3 is shown as 30.
-            nudPortBizSLPMinBizLv.Value = 10 * oPortBiz.nSLPMinBizLv
+            nudPortBizSLPMinBizLv.Value = cPortBiz.nScale * oPortBiz.nSLPMinBizLv
             txtPortBizRev2.Text = Byte2HexStr(oPortBiz.nRev2)
             For a = 0 To oPortBiz.nShopItem.Length - 1
                 ' A shop id of zero or less leaves the slot blank. A positive id is used directly
@@ -210,7 +210,7 @@ Partial Public Class frmMain
         txtItemTypeNameB.Text = Byte2HexStr(oItemType.nName)
         nudItemTypePic.Value = oItemType.nPic
         ' The price spinner shows 100 times the stored value, e.g. a stored 25 is shown as 2500.
-        nudItemTypePrice.Value = 100 * oItemType.nPrice
+        nudItemTypePrice.Value = cItemType.nScalePrice * oItemType.nPrice
         nudItemTypeValue.Value = oItemType.nValue
         txtItemTypeRev.Text = Byte2HexStr(oItemType.Rev)
         cboItemTypeCate.SelectedIndex = oItemType.Cate

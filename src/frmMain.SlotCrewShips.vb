@@ -476,7 +476,7 @@ Partial Public Class frmMain
 			' A member slot of -1 selects the blank first entry of cboMemberSailor.
 			cboMemberSailor.SelectedIndex = .nMember(idxMember) + 1
 			' Salary is stored in tens, so a stored 25 shows as 250.
-			nudPay.Value = 10 * .nSalary(idxMember)
+			nudPay.Value = cSaveSlot.nSalaryScale * .nSalary(idxMember)
 		End With
 	End Sub
 	
@@ -634,8 +634,8 @@ Partial Public Class frmMain
 			
 			' Water and food are stored at ten times the displayed amount, so a stored 350 shows
 			' 35.
-			nudWater.Value = .nWater / 10
-			nudFood.Value = .nFood / 10
+			nudWater.Value = .nWater / cShipLoad.nScaleWF
+			nudFood.Value = .nFood / cShipLoad.nScaleWF
 			nudStuff.Value = .nStuff
 			nudAmmo.Value = .nAmmo
 			nudObs.Value = .nObs
@@ -701,16 +701,16 @@ Partial Public Class frmMain
 			txtShipTypeName.Text = lstShipType.Items(idxShipType)
 			' Minimum level, crew space and standard price are stored divided by ten and
 			' multiplied back for display, so a stored 12 shows 120.
-			nudShipTypeMinInd.Value = 10 * .nMinIndLv
+			nudShipTypeMinInd.Value = cShipType.nScale * .nMinIndLv
 			nudShipTypeStdDur.Value = .nStdDur
 			nudShipTypeMaxTurn.Value = .nMaxTurn
 			nudShipTypeMaxDrive.Value = .nMaxDrive
-			nudShipTypeSpcCrew.Value = 10 * .nMaxSpcCrew
+			nudShipTypeSpcCrew.Value = cShipType.nScale * .nMaxSpcCrew
 			nudShipTypeMinCrew.Value = .nMinCrew
 			nudShipTypeSpcTtl.Value = .nMaxSpcTtl
 			nudShipTypeSpcGun.Value = .nMaxSpcGun
 			txtShipTypeRev.Text = Byte2HexStr(.nRev)
-			nudShipTypeStdPrice.Value = 10 * .nStdPrice
+			nudShipTypeStdPrice.Value = cShipType.nScale * .nStdPrice
 			' The description is the sMsg entry at 168 plus the type position.
 			txtShipTypeDesc.Text = sMsg(168 + idxShipType)
 		End With
